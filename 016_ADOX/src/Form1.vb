@@ -275,18 +275,18 @@ Public Class Form1
         Dim db As New JetEngineClass
 
         'Kann in einer ausführbaren Anwendung nicht vorkommen: Backup überflüssig
-        If File.Exists("c:\Test_BCK.mdb") = True Then File.Delete("c:\Test_BCK.mdb")
+        If File.Exists("c:/test_BCK.mdb") = True Then File.Delete("c:/test_BCK.mdb")
 
         'Verschlüsseln und in Backup-Datei ablegen, dabei Ausgangsdatenbank mit Kennwort versehen
-        db.CompactDatabase("Data Source=c:\Test.mdb;Jet OLEDB:Database Password=test;", "Data Source=c:\Test_BCK.mdb;Jet OLEDB:Encrypt Database=True;Jet OLEDB:Database Password=test")
+        db.CompactDatabase("Data Source=c:/test.mdb;Jet OLEDB:Database Password=test;", "Data Source=c:/test_BCK.mdb;Jet OLEDB:Encrypt Database=True;Jet OLEDB:Database Password=test")
 
-        ' The original is deleted only when the compacted copy exists, so Test.mdb is never
+        ' The original is deleted only when the compacted copy exists, so test.mdb is never
         ' removed without a replacement.
-        If File.Exists("c:\test_BCK.mdb") = True Then File.Delete("c:\Test.mdb")
-        'Ausgangsdatei löschen und Backupdatei in Ausgangsdatei ( müßte c:\test.mdb sein) kopieren
-        System.IO.File.Copy("c:\test_BCK.mdb", "c:\test.mdb")
+        If File.Exists("c:/test_BCK.mdb") = True Then File.Delete("c:/test.mdb")
+        'Ausgangsdatei löschen und Backupdatei in Ausgangsdatei kopieren
+        System.IO.File.Copy("c:/test_BCK.mdb", "c:/test.mdb")
         'Backupdatei wieder löschen
-        If File.Exists("c:\Test.mdb") = True Then File.Delete("c:\Test_BCK.mdb")
+        If File.Exists("c:/test.mdb") = True Then File.Delete("c:/test_BCK.mdb")
 
     End Sub
 
