@@ -25,8 +25,8 @@ Public Class Form1
         Try
             ' Columns.Remove throws when a column is missing, and the empty Catch swallows that;
             ' if the first removal fails, the second is skipped.
-            dataGridView1.Columns.Remove("Vereinsvorsitze")
-            dataGridView1.Columns.Remove("Vereinsmitgliedschaften")
+            dataGridView1.Columns.Remove("VereinsVorsitze")
+            dataGridView1.Columns.Remove("VereinsMitgliedschaften")
         Catch
         End Try
     End Sub
@@ -147,12 +147,12 @@ Public Class Form1
             listBox1.Items.Add("")
 
         Next
-        For Each entry As ObjectStateEntry In ctx.ObjectStateManager.GetObjectStateEntries(EntityState.Deleted)
+        For Each entry As ObjectStateEntry In ctx.ObjectStateManager.GetObjectStateEntries(EntityState.Deleted).Where(Function(en) Not en.IsRelationship)
             listBox1.Items.Add("Gelöscht: " & entry.EntityKey.EntityContainerName & "." & entry.EntityKey.EntitySetName & "." & entry.EntityKey.EntityKeyValues.First().Key & " = " & entry.EntityKey.EntityKeyValues.First().Value)
             listBox1.Items.Add("")
         Next
 
-        For Each entry As ObjectStateEntry In ctx.ObjectStateManager.GetObjectStateEntries(EntityState.Added)
+        For Each entry As ObjectStateEntry In ctx.ObjectStateManager.GetObjectStateEntries(EntityState.Added).Where(Function(en) Not en.IsRelationship)
             listBox1.Items.Add("Hinzugefügt: " & entry.EntityKey.EntityContainerName & "." & entry.EntityKey.EntitySetName)
             ' Added entries have no original values, so only current ones are listed.
             For i As Integer = 0 To entry.CurrentValues.FieldCount - 1
@@ -200,9 +200,10 @@ Public Class Form1
         ' First throws if no club has a chair named Belnezo.
         Dim v As Vereine = (From ve In c.Vereine Where ve.Vorsitzender.Nachname = "Belnezo" Select ve).First()
 
+        v.VorsitzenderReference.Load()
         MessageBox.Show(v.Vorsitzender.Vorname)
 
-        dataGridView2.DataSource = v
+        dataGridView2.DataSource = {v}
 
 
     End Sub

@@ -7,6 +7,10 @@ Imports System.Data.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
+<Assembly: EdmSchemaAttribute()>
+<Assembly: EdmRelationshipAttribute("VereinDBModel", "FK_Vereine_Mitglieder", "Mitglieder", System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Mitglieder), "Vereine", System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Vereine))>
+<Assembly: EdmRelationshipAttribute("VereinDBModel", "Mitgliedsliste", "Mitglieder", System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Mitglieder), "Vereine", System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Vereine))>
+
 #Region "Contexts"
 
 '''<summary>
