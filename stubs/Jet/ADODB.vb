@@ -97,9 +97,6 @@ Namespace ADODB
 
     Public Class Parameters
         Inherits Jet.NamedList(Of Parameter)
-        Friend Sub Add(ByVal p As Parameter)
-            Items.Add(p)
-        End Sub
     End Class
 
     Public Class Command
@@ -121,7 +118,7 @@ Namespace ADODB
                 If m.Success Then
                     For Each p As String In m.Groups(1).Value.Split(","c)
                         Dim pm As Match = Regex.Match(p.Trim(), "^(\[(?<n>[^\]]+)\]|(?<n>\S+))\s*(?<t>.*)$")
-                        _params.Add(New Parameter With {.Name = pm.Groups("n").Value})
+                        _params.Load(New Parameter With {.Name = pm.Groups("n").Value})
                     Next
                 End If
             End Set
@@ -159,9 +156,6 @@ Namespace ADODB
 
     Public Class Fields
         Inherits Jet.NamedList(Of Field)
-        Friend Sub Add(ByVal f As Field)
-            Items.Add(f)
-        End Sub
     End Class
 
     Public Class Recordset
@@ -188,7 +182,7 @@ Namespace ADODB
                 If EOF Then Throw Jet.JetSchema.Fail("Entweder BOF oder EOF ist True, oder der aktuelle Datensatz wurde gelöscht.")
                 Dim f As New Fields
                 For Each c As DataColumn In _rows.Columns
-                    f.Add(New Field With {.Name = c.ColumnName, .Value = _rows.Rows(_pos)(c)})
+                    f.Load(New Field With {.Name = c.ColumnName, .Value = _rows.Rows(_pos)(c)})
                 Next
                 Return f
             End Get

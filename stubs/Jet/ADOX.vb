@@ -229,9 +229,6 @@ Namespace ADOX
         Friend Sub New(ByVal table As Table)
             _table = table
         End Sub
-        Friend Sub Load(ByVal c As Column)
-            Items.Add(c)
-        End Sub
         Public Sub Append(ByVal item As Object, Optional ByVal type As DataTypeEnum = DataTypeEnum.adVarWChar, Optional ByVal definedSize As Integer = 0)
             Dim c As Column = TryCast(item, Column)
             If c Is Nothing Then c = New Column With {.Name = CStr(item), .Type = type, .DefinedSize = definedSize}
@@ -276,9 +273,6 @@ Namespace ADOX
         Friend Sub New(ByVal table As Table)
             _table = table
         End Sub
-        Friend Sub Load(ByVal ix As Index)
-            Items.Add(ix)
-        End Sub
         Public Sub Append(ByVal item As Object, Optional ByVal columns As Object = Nothing)
             Dim ix As Index = DirectCast(item, Index)
             If _table IsNot Nothing Then
@@ -309,9 +303,6 @@ Namespace ADOX
         Private ReadOnly _table As Table
         Friend Sub New(ByVal table As Table)
             _table = table
-        End Sub
-        Friend Sub Load(ByVal k As Key)
-            Items.Add(k)
         End Sub
         Public Sub Append(ByVal item As Object, Optional ByVal type As KeyTypeEnum = KeyTypeEnum.adKeyPrimary, Optional ByVal column As Object = Nothing, Optional ByVal relatedTable As String = "", Optional ByVal relatedColumn As String = "")
             Dim k As Key = DirectCast(item, Key)
@@ -515,6 +506,10 @@ Namespace Jet
     Public MustInherit Class NamedList(Of T)
         Implements IEnumerable
         Protected ReadOnly Items As New List(Of T)
+        ' Adds an item that is already in the database (or, for ADODB, read from it).
+        Friend Sub Load(ByVal item As T)
+            Items.Add(item)
+        End Sub
         Public ReadOnly Property Count() As Integer
             Get
                 Return Items.Count
