@@ -13,4 +13,5 @@ fi
 bash 017_Kapitel/db/start-db.sh
 export LANG=de_DE.UTF-8 MONO_IOMAP=all XDG_DATA_HOME="$(mktemp -d)"
 dotnet build Backend.sln
-xvfb-run -a dotnet test Backend.sln --no-build -m:1
+# -noreset: Xvfb otherwise resets when the last client leaves, and a test starting just then finds no display.
+xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" dotnet test Backend.sln --no-build -m:1
