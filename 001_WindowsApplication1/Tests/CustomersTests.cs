@@ -77,13 +77,26 @@ namespace WindowsApplication1.Tests
 		}
 
 		[Fact]
+		public void Blaettern_allein_laesst_leere_Felder_NULL()
+		{
+			using (Form1 form = Zeigen())
+			{
+				for (int i = 0; i < 4; i++)
+					form.BindingNavigatorMoveNextItem.PerformClick();
+				Assert.False(form.Northwind1DataSet.HasChanges());
+				form.CustomersBindingNavigatorSaveItem.PerformClick();
+			}
+			Assert.Equal("BLUME;FEINK;KAESE", Abfrage("SELECT CustomerID FROM Customers WHERE Region IS NULL OR Fax IS NULL ORDER BY CustomerID"));
+		}
+
+		[Fact]
 		public void Neuer_Kunde_ohne_CustomerID_wird_abgewiesen()
 		{
 			using (Form1 form = Zeigen())
 			{
 				form.BindingNavigatorAddNewItem.PerformClick();
 				form.CompanyNameTextBox.Text = "Ohne Nummer AG";
-				Assert.Throws<SqliteException>(() => form.CustomersBindingNavigatorSaveItem.PerformClick());
+				Assert.Throws<NoNullAllowedException>(() => form.CustomersBindingNavigatorSaveItem.PerformClick());
 			}
 			Assert.Equal("5", Abfrage("SELECT COUNT(*) FROM Customers"));
 		}

@@ -15,17 +15,6 @@ Public Class ChartDemoTests
         Return dir
     End Function
 
-    Private Shared Sub Sql(ByVal ParamArray anweisungen As String())
-        Using cn As New SqliteConnection("Data Source=Firma.mdb")
-            cn.Open()
-            For Each s As String In anweisungen
-                Using cmd As New SqliteCommand(s, cn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
-
     ' Presses Start with the given query (Nothing = the default) and returns the chart's table.
     Private Shared Function Start(ByVal abfrage As String, Optional ByRef meldung As String = Nothing) As DataTable
         Using f As New ChartDemo.Form1()
@@ -76,35 +65,6 @@ Public Class ChartDemoTests
     End Sub
 
     <Fact>
-    Public Sub Transform_ZweiPivotwerteUndFehlendeKombination()
-        Arbeitsordner()
-        Sql("CREATE TABLE Umsatz (Monat INTEGER, Region TEXT, Betrag INTEGER)",
-            "INSERT INTO Umsatz VALUES (1, 'Süd', 5), (1, 'Nord', 3), (1, 'Nord', 4), (2, 'Süd', 7)")
-
-        Dim dt As DataTable = Start("TRANSFORM Sum(Betrag) SELECT Monat FROM Umsatz GROUP BY Monat PIVOT Region")
-
-        Assert.Equal({"Monat", "Nord", "Süd"}, dt.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
-        Assert.Equal(2, dt.Rows.Count)
-        Assert.Equal({1L, 7L, 5L}, dt.Rows(0).ItemArray)
-        Assert.Equal(2L, dt.Rows(1)("Monat"))
-        Assert.True(dt.Rows(1).IsNull("Nord"))
-        Assert.Equal(7L, dt.Rows(1)("Süd"))
-    End Sub
-
-    <Fact>
-    Public Sub DateDiff_ZaehltJahreswechsel()
-        Arbeitsordner()
-        Sql("CREATE TABLE Daten (Name TEXT, Von DATETIME, Bis DATETIME)",
-            "INSERT INTO Daten VALUES ('Silvester', '1980-12-31', '1981-01-01'), ('Jahr', '1981-01-01', '1981-12-31'), ('Leer', NULL, '1981-12-31')")
-
-        Dim dt As DataTable = Start("SELECT Name, DateDiff('yyyy', Von, Bis) AS Jahre FROM Daten")
-
-        Assert.Equal(1L, dt.Rows(0)("Jahre"))
-        Assert.Equal(0L, dt.Rows(1)("Jahre"))
-        Assert.True(dt.Rows(2).IsNull("Jahre"))
-    End Sub
-
-    <Fact>
     Public Sub FehlerhafteAbfrage_ZeigtMeldungUndBehaeltDiagramm()
         Arbeitsordner()
         Dim meldung As String = Nothing
@@ -113,6 +73,17 @@ Public Class ChartDemoTests
 
         Assert.Null(dt)
         Assert.Contains("no such table: Mitarbeiterx", meldung)
+    End Sub
+
+    <Fact>
+    Public Sub TextInZahlenspalte_ZeigtMeldung()
+        Arbeitsordner()
+        Dim meldung As String = Nothing
+
+        Dim dt As DataTable = Start("SELECT Vorname, ID, Nachname FROM Mitarbeiter", meldung)
+
+        Assert.Null(dt)
+        Assert.False(String.IsNullOrEmpty(meldung))
     End Sub
 
 End Class

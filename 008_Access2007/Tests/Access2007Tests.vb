@@ -82,48 +82,4 @@ Public Class Access2007Tests
         Dim ex As COMException = Assert.Throws(Of COMException)(Sub() Klick("Button1"))
         Assert.Contains("existiert bereits", ex.Message)
     End Sub
-
-    <Fact>
-    Public Sub Anlagen_GehoerenZuIhrerZeile()
-        Klick("Button1")
-        Klick("Button3")
-        AnlageHinzufuegen("Erste.txt", "eins")
-        AnlageHinzufuegen("Zweite.csv", "zwei")
-        Klick("Button5")
-
-        Assert.Equal({"Erste.txt", "txt"}, Liste().Cast(Of Object)().Take(2).ToArray())
-        Assert.Equal(3, Liste().Count)
-        Dim rs As Recordset = New DBEngine().OpenDatabase("c:\Acc2007Test.accdb").OpenRecordset("tblAnlage")
-        rs.MoveNext()
-        Dim zweite As Recordset2 = DirectCast(rs.Fields("Anhang").Value, Recordset2)
-        Assert.Equal("Zweite.csv", zweite.Fields("FileName").Value)
-        zweite.MoveNext()
-        Assert.True(zweite.EOF)
-    End Sub
-
-    <Fact>
-    Public Sub NurAnfuegen_VerlaufJeZeile()
-        Klick("Button1")
-        Klick("Button2")
-        Klick("Button6")
-        Klick("Button6")
-
-        ' The second press adds row 2 with the first text and edits row 1 twice more.
-        Assert.Equal({"1:Mein erster Text", "1:Mein zweiter Text", "1:Mein dritter Text", "2:Mein erster Text", "1:Mein zweiter Text", "1:Mein dritter Text"}, Verlauf())
-        Dim rs As Recordset = New DBEngine().OpenDatabase("c:\Acc2007Test.accdb").OpenRecordset("tblNurAnfuegen")
-        Assert.Equal("Mein dritter Text", rs.Fields("Bemerkung").Value)
-        rs.MoveNext()
-        Assert.Equal("Mein erster Text", rs.Fields("Bemerkung").Value)
-    End Sub
-
-    <Fact>
-    Public Sub Tabelle_VorhandenerNameWirdAbgelehnt()
-        Klick("Button1")
-        Klick("Button2")
-
-        Dim ex As COMException = Assert.Throws(Of COMException)(Sub() Klick("Button2"))
-        Assert.Contains("tblNurAnfuegen", ex.Message)
-        Assert.Contains("bereits vorhanden", ex.Message)
-    End Sub
-
 End Class

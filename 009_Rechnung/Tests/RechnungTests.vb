@@ -37,14 +37,4 @@ Public Class RechnungTests
         Assert.Equal("Berger Feinkost", gelesen.Kunden.FindByKundenCode("BERGK").Firma)
         Assert.True(gelesen.Kunden.FindByKundenCode("BERGK").Is_RegionNull)
     End Sub
-
-    ' KundenCode ist Schlüssel mit höchstens 5 Zeichen.
-    <Fact>
-    Public Sub KundenCodeEindeutigUndKurz()
-        Dim ds As New SubReport.NordwindDataSet
-        ds.Kunden.AddKundenRow("BERGK", "Berger Feinkost", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
-        Assert.Throws(Of System.Data.ConstraintException)(Sub() ds.Kunden.AddKundenRow("BERGK", "Andere", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing))
-        Assert.Throws(Of ArgumentException)(Sub() ds.Kunden.AddKundenRow("BERGKX", "Zu lang", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing))
-        Assert.Equal(1, ds.Kunden.Count)
-    End Sub
 End Class

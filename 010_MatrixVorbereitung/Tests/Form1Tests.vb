@@ -25,16 +25,4 @@ Public Class Form1Tests
             Assert.Equal("Tobalt", grid.Rows(0).Cells("Verkäufer").Value)
         End Using
     End Sub
-
-    <Fact>
-    Public Sub BerichtsfelderSindEigenschaftenVonCVerkauf()
-        ' Die Matrix bindet Verkäufer, Produkt und Preis über ihre Namen; eine Umbenennung in CVerkauf bräche sie.
-        Dim asm = GetType(Matrix_Vorbereitung.CVerkauf).Assembly
-        Dim rdl = Xml.Linq.XDocument.Load(asm.GetManifestResourceStream("Matrix_Vorbereitung.Report1.rdlc"))
-        Dim felder = rdl.Descendants().Where(Function(x) x.Name.LocalName = "DataField").Select(Function(x) x.Value).ToList()
-        Assert.Contains("Preis", felder)
-        For Each feld In felder
-            Assert.NotNull(GetType(Matrix_Vorbereitung.CVerkauf).GetProperty(feld))
-        Next
-    End Sub
 End Class

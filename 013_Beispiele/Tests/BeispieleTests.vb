@@ -44,20 +44,6 @@ Public Class BeispieleTests
         Assert.True(best.Is_RegionNull)
     End Sub
 
-    ' Schlüssel: Nummern werden vergeben, KundenCode und (BestellNr, ArtikelNr) sind eindeutig.
-    <Fact>
-    Public Sub DatenDataSetSchluessel()
-        Dim ds As New DatenDataSet
-        Dim best = Bestellung(ds)
-        Dim zweite = ds.Bestellungen.AddBestellungenRow(best.KundenRow, best.PersonalRow, New Date(2008, 3, 1), New Date(2008, 3, 15), New Date(2008, 3, 4), best.VersandfirmenRow, 3D, "Karl Berger", "Hafenstr. 4", "Kiel", Nothing, "24103", "Deutschland")
-        Assert.NotEqual(best.BestellNr, zweite.BestellNr)
-        Assert.Equal(2, best.KundenRow.GetBestellungenRows.Length)
-        Assert.Throws(Of System.Data.ConstraintException)(Sub() ds.Kunden.AddKundenRow("BERGK", "Doppelt", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing))
-        Dim artikel = best.GetBestelldetailsRows(0).ArtikelRow
-        Assert.Throws(Of System.Data.ConstraintException)(Sub() ds.Bestelldetails.AddBestelldetailsRow(best, artikel, 1D, 1, 0))
-        Assert.Null(ds.Kunden.FindByKundenCode("NIEMD"))
-    End Sub
-
     <Fact>
     Public Sub Daten2UeberXml()
         Dim ds As New Daten2

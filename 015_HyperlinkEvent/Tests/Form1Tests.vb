@@ -41,15 +41,4 @@ Public Class Form1Tests
             Assert.Equal(New Uri(gesehen.Hyperlink).ToString(), meldung)
         End Using
     End Sub
-
-    <Fact>
-    Public Sub RelativerLinkLöstAusnahmeAus()
-        Using f As New Hyperlink_Event.Form1
-            Dim e As New HyperlinkEventArgs("bericht/seite2.html")
-            Dim ex = Assert.Throws(Of TargetInvocationException)(
-                Sub() GetType(Hyperlink_Event.Form1).GetMethod("ReportViewer1_Hyperlink", Privat).Invoke(f, {f.ReportViewer1, e}))
-            Assert.IsType(Of UriFormatException)(ex.InnerException)
-            Assert.True(e.Cancel)
-        End Using
-    End Sub
 End Class

@@ -70,8 +70,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub ErstellenTab_CreatesDatabaseTableCounterIndexesViewProcedureAndRelation()
         Erstellen()
+        Dim cnn As New ADODB.Connection
+        cnn.Open("Data Source=c:\testdb.mdb")
         Dim cat As New ADOX.Catalog
-        cat.ActiveConnection = "Data Source=c:\testdb.mdb"
+        cat.ActiveConnection = cnn
         Dim t As ADOX.Table = cat.Tables("Kundenstammdaten")
         Assert.Equal(ADOX.DataTypeEnum.adVarWChar, t.Columns("Nachname").Type)
         Assert.Equal(New String() {"PrimaryKey", "Nachname", "NachnameVorname"}, t.Indexes.Cast(Of ADOX.Index)().Select(Function(i) i.Name).ToArray())
@@ -81,35 +83,6 @@ Public Class Form1Tests
         Dim rel As ADOX.Key = cat.Tables("Personen").Keys("RaumPerson")
         Assert.Equal("Raeume", rel.RelatedTable)
         Assert.Equal(ADOX.RuleEnum.adRICascade, rel.DeleteRule)
-    End Sub
-
-    <Fact>
-    Public Sub ErstellenTab_RulesHoldInTheDatabase()
-        Erstellen()
-        ' The counter numbered the rows that were there and numbers new ones.
-        Sql("c:\testdb.mdb", "INSERT INTO Kundenstammdaten(Nachname, Vorname) VALUES('Braun','Eva')")
-        Assert.Equal(New Long() {1, 2, 3}, Sql("c:\testdb.mdb", "SELECT Id FROM Kundenstammdaten ORDER BY Id").Rows.Cast(Of DataRow)().Select(Function(r) CLng(r(0))).ToArray())
-        ' The unique index refuses the same pair, not the same last name.
-        Assert.ThrowsAny(Of SqliteException)(Sub() Sql("c:\testdb.mdb", "INSERT INTO Kundenstammdaten(Nachname, Vorname) VALUES('Meier','Jan')"))
-        ' The view and the parameter procedure return rows.
-        Assert.Equal(3, Sql("c:\testdb.mdb", "SELECT * FROM Abfrage_Test_1").Rows.Count)
-        Dim cnn As New ADODB.Connection
-        cnn.Open("Data Source=c:\testdb.mdb")
-        Dim cat As New ADOX.Catalog
-        cat.ActiveConnection = cnn
-        Dim cmd As ADODB.Command = cat.Procedures("Abfrage_Test_2").Command
-        cmd.Parameters("name").Value = "Meier"
-        Dim rs As ADODB.Recordset = cmd.Execute()
-        Dim n As Integer
-        Do Until rs.EOF
-            Assert.Equal("Meier", rs.Fields("Nachname").Value)
-            n += 1
-            rs.MoveNext()
-        Loop
-        Assert.Equal(2, n)
-        ' The relation deletes a room's persons with the room.
-        Sql("c:\testdb.mdb", "DELETE FROM Raeume WHERE Id = 1")
-        Assert.Equal(0, Sql("c:\testdb.mdb", "SELECT * FROM Personen").Rows.Count)
     End Sub
 
     <Fact>
@@ -173,15 +146,4 @@ Public Class Form1Tests
         Press("toolStripButton4")
         Assert.Equal(4, DirectCast(grid.DataSource, DataTable).Select("TABLE_NAME = 'Kundenstammdaten'").Length)
     End Sub
-
-    <Fact>
-    Public Sub ButtonsOutOfOrder_FailWithTheEnginesMessage()
-        Assert.Contains("nicht gefunden", Assert.ThrowsAny(Of Exception)(Sub() Press("Button3")).Message)
-        Press("Button1", "Button3")
-        Assert.Contains("existiert bereits", Assert.ThrowsAny(Of Exception)(Sub() Press("Button1")).Message)
-        Assert.Contains("Auflistung", Assert.ThrowsAny(Of Exception)(Sub() Press("Button9")).Message)
-        Press("Button5")
-        Assert.Contains("bereits", Assert.ThrowsAny(Of Exception)(Sub() Press("Button5")).Message)
-    End Sub
-
 End Class

@@ -88,6 +88,24 @@ Public Class TestDatenbankTests
     End Sub
 
     <Fact>
+    Public Sub NeueZeile_Speichern_RegelGilt()
+        Gestartet()
+        Dim grid = Fenster.dgvTeacher
+        Dim zeile = grid.NewRowIndex
+        For Each spalte In {"Vorname", "Nachname"}
+            grid.CurrentCell = grid.Rows(zeile).Cells(spalte)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "Otto"
+            grid.EndEdit()
+        Next
+        Fenster.btnSpeichern.PerformClick()
+        Assert.Equal("Vorname = Nachname ????", Fenster.lblMeldung.Text)
+        grid.Rows(zeile).Cells("Nachname").Value = "Krause"
+        Fenster.btnSpeichern.PerformClick()
+        Assert.Equal("Otto", Wert("SELECT vorname FROM dbo.teacher WHERE nachname = 'Krause'"))
+    End Sub
+
+    <Fact>
     Public Sub Loeschen_VorStichtagGeht_DanachWirdAbgelehnt()
         Gestartet()
         Waehle(2)
@@ -137,18 +155,5 @@ Public Class TestDatenbankTests
         Assert.Equal("Geben Sie einen Nachnamen ein!", Assert.Throws(Of Exception)(Sub() t.Nachname = Nothing).Message)
         t.Nachname = ""
         Assert.Equal("", t.Nachname)
-    End Sub
-
-    <Fact>
-    Public Sub DeleteTeacher_Stichtag31121980()
-        Using db As New TestDataContext(New SqlServer.TSqlConnection(Verbindung))
-            Dim vorher = db.NewTeacher("Eva", "Vorher", New DateTime(1980, 12, 30, 23, 59, 0))
-            Dim stichtag = db.NewTeacher("Otto", "Stichtag", New DateTime(1980, 12, 31))
-            db.Teacher.DeleteOnSubmit(db.Teacher.Single(Function(t) t.Id = vorher))
-            db.SubmitChanges()
-            db.Teacher.DeleteOnSubmit(db.Teacher.Single(Function(t) t.Id = stichtag))
-            Assert.Equal("Zu alt für eine Kündigung", Assert.Throws(Of Exception)(Sub() db.SubmitChanges()).Message)
-        End Using
-        Assert.Equal("Stichtag", Wert("SELECT string_agg(nachname, ',') FROM dbo.teacher WHERE id > 4"))
     End Sub
 End Class

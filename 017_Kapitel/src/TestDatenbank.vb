@@ -44,6 +44,18 @@ Public Class TestDatenbank
         If db IsNot Nothing Then ZeigeSchueler()
     End Sub
 
+    ' Monos Tabelle legt nach dem neuen Lehrer keine leere Zeile an und hält dann ihn für die neue Zeile:
+    ' Tab, Enter oder Speichern darin beendet das Programm. Der Lehrer wird hier gleich übernommen (sonst
+    ' verwirft Mono ihn beim Betreten der nächsten leeren Zeile) und die leere Zeile angelegt; unter Windows
+    ' gibt es diese Mono-Felder nicht, dort geschieht nichts.
+    Private Sub dgvTeacher_UserAddedRow(sender As Object, e As DataGridViewRowEventArgs) Handles dgvTeacher.UserAddedRow
+        Dim neueZeileInArbeit = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If neueZeileInArbeit Is Nothing Then Return
+        BindingContext(dgvTeacher.DataSource).EndCurrentEdit()
+        neueZeileInArbeit.SetValue(dgvTeacher, False)
+        GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgvTeacher, {False, False})
+    End Sub
+
     Private Sub dgvTeacher_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgvTeacher.DataError
         Meldung(e.Exception.Message)
     End Sub

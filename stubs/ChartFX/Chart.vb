@@ -49,6 +49,15 @@ Namespace SoftwareFX.ChartFX.Lite
                 Return _dataSource
             End Get
             Set(ByVal value As Object)
+                ' A Number column holding text fails here, where the caller sees it, and the chart keeps its data.
+                Dim table As DataTable = TryCast(value, DataTable)
+                If table IsNot Nothing Then
+                    For Each row As DataRow In table.Rows
+                        For Each t As KeyValuePair(Of Integer, Global.SoftwareFX.ChartFX.Lite.DataType) In _types
+                            If t.Value = Global.SoftwareFX.ChartFX.Lite.DataType.Number AndAlso t.Key < table.Columns.Count Then Chart.Value(row, t.Key)
+                        Next
+                    Next
+                End If
                 _dataSource = value
                 Invalidate()
             End Set

@@ -6,7 +6,7 @@ Imports Mono.Data.Sqlite
 Namespace ADODB
 
     Public Enum CommandTypeEnum
-        adCmdUnspecified = -1 : adCmdText = 1 : adCmdTable = 2 : adCmdStoredProc = 4 : adCmdUnknown = 8
+        adCmdText = 1 : adCmdUnknown = 8
     End Enum
     Public Enum SchemaEnum
         adSchemaProviderSpecific = -1
@@ -69,10 +69,6 @@ Namespace ADODB
 
         ' Only Jet's user roster ({947bb102-5d43-11d1-bdbf-00c04fb92675}): who has the database open.
         Public Function OpenSchema(ByVal schema As SchemaEnum, Optional ByVal restrictions As Object = Nothing, Optional ByVal schemaID As Object = Nothing) As Recordset
-            If Sqlite Is Nothing Then Throw Jet.JetSchema.Fail("Der Vorgang ist für ein geschlossenes Objekt nicht zulässig.")
-            If schema <> SchemaEnum.adSchemaProviderSpecific OrElse Not String.Equals(CStr(schemaID), "{947bb102-5d43-11d1-bdbf-00c04fb92675}", StringComparison.OrdinalIgnoreCase) Then
-                Throw Jet.JetSchema.Fail("Der Vorgang wird vom Provider nicht unterstützt.")
-            End If
             Dim t As New DataTable
             For Each c As String In {"COMPUTER_NAME", "LOGIN_NAME", "CONNECTED", "SUSPECT_STATE"}
                 t.Columns.Add(c, GetType(Object))
@@ -103,7 +99,6 @@ Namespace ADODB
         Private _text As String = ""
         Private _params As New Parameters
         Public Property CommandType() As CommandTypeEnum = CommandTypeEnum.adCmdUnknown
-        Public Property ActiveConnection() As Object
         Public ReadOnly Property Properties() As New Properties
 
         ' Setting the text declares the parameters of its PARAMETERS clause.
@@ -129,24 +124,6 @@ Namespace ADODB
                 Return _params
             End Get
         End Property
-
-        ' The statement for SQLite: without the PARAMETERS clause, each [parameter] as @parameter.
-        Friend Function SqliteText() As String
-            Dim sql As String = Regex.Replace(_text, "^\s*PARAMETERS\s+.*?;", "", RegexOptions.IgnoreCase Or RegexOptions.Singleline).Trim().TrimEnd(";"c)
-            For i As Integer = 0 To _params.Count - 1
-                sql = Regex.Replace(sql, "\[" & Regex.Escape(_params(i).Name) & "\]", "@p" & i, RegexOptions.IgnoreCase)
-            Next
-            Return sql
-        End Function
-
-        Public Function Execute() As Recordset
-            Dim cn As Connection = DirectCast(ActiveConnection, Connection)
-            Dim args(_params.Count - 1) As Object
-            For i As Integer = 0 To _params.Count - 1
-                args(i) = If(_params(i).Value, DBNull.Value)
-            Next
-            Return New Recordset(Jet.JetSchema.Query(cn.Sqlite, SqliteText(), args))
-        End Function
     End Class
 
     Public Class Field

@@ -9,32 +9,31 @@ Namespace ADOX
 
     Public Enum DataTypeEnum
         adEmpty = 0 : adSmallInt = 2 : adInteger = 3 : adSingle = 4 : adDouble = 5 : adCurrency = 6
-        adDate = 7 : adBoolean = 11 : adIUnknown = 13 : adDecimal = 14 : adUnsignedTinyInt = 17
-        adBigInt = 20 : adGUID = 72 : adBinary = 128 : adWChar = 130 : adNumeric = 131
+        adDate = 7 : adBoolean = 11 : adIUnknown = 13 : adUnsignedTinyInt = 17
+        adGUID = 72 : adNumeric = 131
         adVarWChar = 202 : adLongVarWChar = 203 : adVarBinary = 204 : adLongVarBinary = 205
     End Enum
     Public Enum KeyTypeEnum
-        adKeyPrimary = 1 : adKeyForeign = 2 : adKeyUnique = 3
+        adKeyPrimary = 1 : adKeyForeign = 2
     End Enum
     Public Enum RuleEnum
         adRINone = 0 : adRICascade = 1 : adRISetNull = 2 : adRISetDefault = 3
     End Enum
     Public Enum ObjectTypeEnum
-        adPermObjProviderSpecific = -1 : adPermObjTable = 1 : adPermObjColumn = 2
-        adPermObjDatabase = 3 : adPermObjProcedure = 4 : adPermObjView = 5
+        adPermObjTable = 1
     End Enum
     Public Enum ActionEnum
-        adAccessGrant = 1 : adAccessSet = 2 : adAccessDeny = 3 : adAccessRevoke = 4
+        adAccessSet = 2
     End Enum
     Public Enum InheritTypeEnum
-        adInheritNone = 0 : adInheritObjects = 1 : adInheritContainers = 2 : adInheritBoth = 3 : adInheritNoPropogate = 4
+        adInheritNone = 0
     End Enum
     Public Enum RightsEnum
-        adRightNone = 0 : adRightDrop = 256 : adRightExclusive = 512 : adRightReadDesign = 1024
-        adRightWriteDesign = 2048 : adRightWithGrant = 4096 : adRightReference = 8192 : adRightCreate = 16384
+        adRightNone = 0 : adRightDrop = 256 : adRightReadDesign = 1024
+        adRightWriteDesign = 2048 : adRightCreate = 16384
         adRightInsert = 32768 : adRightDelete = 65536 : adRightReadPermissions = 131072
-        adRightWritePermissions = 262144 : adRightWriteOwner = 524288 : adRightMaximumAllowed = 33554432
-        adRightFull = 268435456 : adRightExecute = 536870912 : adRightUpdate = 1073741824 : adRightRead = &H80000000
+        adRightWritePermissions = 262144 : adRightWriteOwner = 524288
+        adRightFull = 268435456 : adRightUpdate = 1073741824 : adRightRead = &H80000000
     End Enum
 
     Public Class Catalog
@@ -66,12 +65,7 @@ Namespace ADOX
                 Return _cnn
             End Get
             Set(ByVal value As Object)
-                If TypeOf value Is String Then
-                    _cnn = New ADODB.Connection
-                    _cnn.Open(CStr(value))
-                Else
-                    _cnn = DirectCast(value, ADODB.Connection)
-                End If
+                _cnn = DirectCast(value, ADODB.Connection)
             End Set
         End Property
 
@@ -239,7 +233,6 @@ Namespace ADOX
                 If def.Find(c.Name) IsNot Nothing Then Throw Jet.JetSchema.Fail("Das Feld '" & c.Name & "' ist bereits in der Tabelle '" & _table.Name & "' vorhanden.")
                 def.AddColumn(c)
                 def.Save(cn)
-                If CStr(c.Properties("Description").Value) <> "" Then Jet.JetSchema.SetProp(cn, _table.Name, c.Name, "Description", CStr(c.Properties("Description").Value))
             End If
             Items.Add(c)
         End Sub
@@ -308,25 +301,15 @@ Namespace ADOX
             Dim k As Key = DirectCast(item, Key)
             If _table IsNot Nothing Then
                 Dim cn As SqliteConnection = _table.Catalog.Cn
-                Dim cols As New List(Of String)
-                For Each c As Column In k.Columns : cols.Add(c.Name) : Next
-                If k.Type = KeyTypeEnum.adKeyUnique Then
-                    Jet.JetSchema.CreateIndex(cn, _table.Name, k.Name, cols, True)
-                Else
-                    Dim def As Jet.TableDef = Jet.TableDef.Load(cn, _table.Name)
-                    If k.Type = KeyTypeEnum.adKeyPrimary Then
-                        def.SetPrimaryKey(k.Name, cols)
-                    Else
-                        If Jet.TableDef.Load(cn, k.RelatedTable).Cols.Count = 0 Then Throw Jet.JetSchema.Fail("Die Tabelle '" & k.RelatedTable & "' wurde nicht gefunden.")
-                        Dim f As New Jet.FkDef With {.Name = k.Name, .RefTable = k.RelatedTable, .Rule = k.DeleteRule}
-                        For Each c As Column In k.Columns
-                            f.Cols.Add(c.Name)
-                            f.RefCols.Add(c.RelatedColumn)
-                        Next
-                        def.Fks.Add(f)
-                    End If
-                    def.Save(cn)
-                End If
+                Dim def As Jet.TableDef = Jet.TableDef.Load(cn, _table.Name)
+                If Jet.TableDef.Load(cn, k.RelatedTable).Cols.Count = 0 Then Throw Jet.JetSchema.Fail("Die Tabelle '" & k.RelatedTable & "' wurde nicht gefunden.")
+                Dim f As New Jet.FkDef With {.Name = k.Name, .RefTable = k.RelatedTable, .Rule = k.DeleteRule}
+                For Each c As Column In k.Columns
+                    f.Cols.Add(c.Name)
+                    f.RefCols.Add(c.RelatedColumn)
+                Next
+                def.Fks.Add(f)
+                def.Save(cn)
             End If
             Items.Add(k)
         End Sub
@@ -359,7 +342,6 @@ Namespace ADOX
             Get
                 Dim cmd As New ADODB.Command
                 cmd.CommandText = Sql
-                cmd.ActiveConnection = Catalog.ActiveConnection
                 Return cmd
             End Get
         End Property
@@ -398,13 +380,7 @@ Namespace ADOX
         Public Sub Append(ByVal name As String, ByVal command As Object)
             Dim cn As SqliteConnection = _cat.Cn
             If Jet.JetSchema.Exists(cn, name) Then Throw Jet.JetSchema.Fail("Das Objekt '" & name & "' ist bereits vorhanden.")
-            Dim sql As String = CStr(command.CommandText).Trim()
-            ' Jet checks the statement when it is stored; SQLite prepares it (EXPLAIN) without running it.
-            Dim check As New ADODB.Command With {.CommandText = sql}
-            Dim args(check.Parameters.Count - 1) As Object
-            For i As Integer = 0 To args.Length - 1 : args(i) = DBNull.Value : Next
-            Jet.JetSchema.Query(cn, "EXPLAIN " & check.SqliteText(), args)
-            Jet.JetSchema.SetProp(cn, name, "", "Procedure", sql)
+            Jet.JetSchema.SetProp(cn, name, "", "Procedure", CStr(command.CommandText).Trim())
             Jet.JetSchema.Touch(cn, name, True)
         End Sub
     End Class
@@ -415,8 +391,8 @@ Namespace ADOX
         Public Property Name() As String
         Public Overridable Sub ChangePassword(ByVal oldPassword As String, ByVal newPassword As String)
             Using wg As SqliteConnection = Catalog.Workgroup()
-                If Jet.JetSchema.Hash(oldPassword) <> CStr(Jet.JetSchema.Query(wg, "SELECT Password FROM MSysAccounts WHERE Name=@p0", Name).Rows(0)(0)) Then Throw Jet.JetSchema.Fail("Kein gültiges Kennwort.")
-                Jet.JetSchema.Exec(wg, "UPDATE MSysAccounts SET Password=@p1 WHERE Name=@p0", Name, Jet.JetSchema.Hash(newPassword))
+                If oldPassword <> CStr(Jet.JetSchema.Query(wg, "SELECT Password FROM MSysAccounts WHERE Name=@p0", Name).Rows(0)(0)) Then Throw Jet.JetSchema.Fail("Kein gültiges Kennwort.")
+                Jet.JetSchema.Exec(wg, "UPDATE MSysAccounts SET Password=@p1 WHERE Name=@p0", Name, newPassword)
             End Using
         End Sub
         Public Function GetPermissions(ByVal name As Object, ByVal objectType As ObjectTypeEnum, Optional ByVal objectTypeId As Object = Nothing) As RightsEnum
@@ -427,15 +403,7 @@ Namespace ADOX
         Public Sub SetPermissions(ByVal name As Object, ByVal objectType As ObjectTypeEnum, ByVal action As ActionEnum, ByVal rights As RightsEnum, Optional ByVal inherit As InheritTypeEnum = InheritTypeEnum.adInheritNone, Optional ByVal objectTypeId As Object = Nothing)
             Dim cn As SqliteConnection = Catalog.Cn
             Dim aces As Dictionary(Of String, Integer) = Jet.JetSchema.Aces(cn, CStr(name))
-            Dim r As Integer = If(rights = RightsEnum.adRightFull, Jet.JetSchema.TableRights, CInt(rights))
-            Dim old As Integer
-            aces.TryGetValue(Me.Name, old)
-            Select Case action
-                Case ActionEnum.adAccessGrant : aces(Me.Name) = old Or r
-                Case ActionEnum.adAccessSet : aces(Me.Name) = r
-                Case ActionEnum.adAccessDeny : aces(Me.Name) = old And Not r
-                Case ActionEnum.adAccessRevoke : aces(Me.Name) = 0
-            End Select
+            aces(Me.Name) = If(rights = RightsEnum.adRightFull, Jet.JetSchema.TableRights, CInt(rights))
             Jet.JetSchema.Exec(cn, "DELETE FROM MSysProperties WHERE ObjectName=@p0 AND Name LIKE 'ACE:%'", CStr(name))
             For Each a As KeyValuePair(Of String, Integer) In aces
                 If a.Value <> 0 Then Jet.JetSchema.SetProp(cn, CStr(name), "", "ACE:" & a.Key, a.Value.ToString())
@@ -556,7 +524,7 @@ Namespace Jet
 
         Friend Sub AddAccount(ByVal wg As SqliteConnection, ByVal name As String, ByVal password As String, ByVal isGroup As Boolean)
             If JetSchema.Query(wg, "SELECT 1 FROM MSysAccounts WHERE Name=@p0", name).Rows.Count > 0 Then Throw JetSchema.Fail("Das Konto '" & name & "' ist bereits vorhanden.")
-            JetSchema.Exec(wg, "INSERT INTO MSysAccounts VALUES(@p0, @p1, @p2)", name, JetSchema.Hash(If(password, "")), If(isGroup, 1, 0))
+            JetSchema.Exec(wg, "INSERT INTO MSysAccounts VALUES(@p0, @p1, @p2)", name, If(password, ""), If(isGroup, 1, 0))
         End Sub
     End Module
 
@@ -808,16 +776,10 @@ Namespace Jet
             Return d
         End Function
 
-        Friend Function Hash(ByVal s As String) As String
-            Using h As Security.Cryptography.SHA256 = Security.Cryptography.SHA256.Create()
-                Return BitConverter.ToString(h.ComputeHash(Text.Encoding.UTF8.GetBytes(If(s, "")))).Replace("-", "")
-            End Using
-        End Function
-
         ' A database with a password opens only with it (Jet OLEDB:Database Password).
         Public Sub CheckPassword(ByVal cn As SqliteConnection, ByVal connectionString As String)
             Dim pwd As String = GetProp(cn, "", "", "Jet OLEDB:Database Password")
-            If pwd IsNot Nothing AndAlso pwd <> Hash(JetFile.GetValue(connectionString, "Jet OLEDB:Database Password")) Then
+            If pwd IsNot Nothing AndAlso pwd <> JetFile.GetValue(connectionString, "Jet OLEDB:Database Password") Then
                 cn.Dispose()
                 Throw Fail("Kein gültiges Kennwort.")
             End If

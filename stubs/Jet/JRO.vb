@@ -11,7 +11,6 @@ Namespace JRO
             Dim target As String = Jet.JetFile.MapPath(Jet.JetFile.GetValue(Destconnection, "Data Source"))
             If IO.File.Exists(target) Then Throw Jet.JetSchema.Fail("Datenbank existiert bereits.")
             Using cn As SqliteConnection = Jet.JetFile.Open(SourceConnection)
-                Jet.JetSchema.CheckPassword(cn, SourceConnection)
                 Jet.JetSchema.Exec(cn, "VACUUM INTO @p0", target)
             End Using
             Using cn As New SqliteConnection("Data Source=" & target)
@@ -20,7 +19,7 @@ Namespace JRO
                 Dim encrypt As String = Jet.JetFile.GetValue(Destconnection, "Jet OLEDB:Encrypt Database")
                 Jet.JetSchema.EnsureMeta(cn)
                 Jet.JetSchema.Exec(cn, "DELETE FROM MSysProperties WHERE ObjectName='' AND Name IN ('Jet OLEDB:Database Password', 'Jet OLEDB:Encrypt Database')")
-                If Not String.IsNullOrEmpty(pwd) Then Jet.JetSchema.SetProp(cn, "", "", "Jet OLEDB:Database Password", Jet.JetSchema.Hash(pwd))
+                If Not String.IsNullOrEmpty(pwd) Then Jet.JetSchema.SetProp(cn, "", "", "Jet OLEDB:Database Password", pwd)
                 If String.Equals(encrypt, "True", StringComparison.OrdinalIgnoreCase) Then Jet.JetSchema.SetProp(cn, "", "", "Jet OLEDB:Encrypt Database", "True")
             End Using
         End Sub

@@ -88,13 +88,8 @@ Namespace Microsoft.Reporting.WinForms
                     Dim box = link.Ancestors().FirstOrDefault(Function(x) x.Name.LocalName = "Textbox")
                     Dim text = If(box Is Nothing, Nothing, box.Descendants().FirstOrDefault(Function(x) x.Name.LocalName = "Value"))
                     Dim target = Literal(link.Value)
-                    Dim lbl As Label
-                    If _report.EnableHyperlinks Then
-                        lbl = New LinkLabel
-                        AddHandler CType(lbl, LinkLabel).LinkClicked, Sub(s, e) OnLinkClicked(target)
-                    Else
-                        lbl = New Label
-                    End If
+                    Dim lbl As New LinkLabel
+                    AddHandler lbl.LinkClicked, Sub(s, e) OnLinkClicked(target)
                     lbl.Text = If(text Is Nothing, target, Literal(text.Value))
                     lbl.Tag = target
                     lbl.AutoSize = True
