@@ -73,17 +73,12 @@ Public Class ChartDemoTests
 
         Assert.Null(dt)
         Assert.Contains("no such table: Mitarbeiterx", meldung)
-    End Sub
 
-    <Fact>
-    Public Sub TextInZahlenspalte_ZeigtMeldung()
-        Arbeitsordner()
-        Dim meldung As String = Nothing
-
-        Dim dt As DataTable = Start("SELECT Vorname, ID, Nachname FROM Mitarbeiter", meldung)
+        ' Text in a column the form marks as Number: the chart refuses it where the form's Catch sees it.
+        meldung = Nothing
+        dt = Start("SELECT Vorname, ID, Nachname FROM Mitarbeiter", meldung)
 
         Assert.Null(dt)
         Assert.False(String.IsNullOrEmpty(meldung))
     End Sub
-
 End Class

@@ -60,10 +60,7 @@ Namespace ADOX
             Return cnn
         End Function
 
-        Public Property ActiveConnection() As Object
-            Get
-                Return _cnn
-            End Get
+        Public WriteOnly Property ActiveConnection() As Object
             Set(ByVal value As Object)
                 _cnn = DirectCast(value, ADODB.Connection)
             End Set
