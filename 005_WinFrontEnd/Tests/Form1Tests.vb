@@ -148,6 +148,16 @@ Public Class Form1Tests
             Dim gesendet = dienst.Anfragen.Last(Function(a) a.Contains("Set_Stammdaten"))
             Assert.Contains("Aktenordner", gesendet)
             Assert.DoesNotContain("Bergk", gesendet)
+
+            ' The group grid's new-row line, then no current group: neither the filter nor a new article's
+            ' defaults (raised as .NET does; Mono never raises DefaultValuesNeeded) fail.
+            Ctl(Of CheckBox)(f, "checkBox1").Checked = True
+            gruppen.CurrentCell = gruppen.Rows(gruppen.Rows.Count - 1).Cells(1)
+            Ctl(Of CheckBox)(f, "checkBox1").Checked = False
+            gruppen.CurrentCell = Nothing
+            Dim liste = Ctl(Of DataGridView)(f, "dataGridView2")
+            Dim neu As New DataGridViewRowEventArgs(liste.Rows(liste.NewRowIndex))
+            GetType(DataGridView).GetMethod("OnDefaultValuesNeeded", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(liste, {neu})
         End Using
     End Sub
 

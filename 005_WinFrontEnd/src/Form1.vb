@@ -118,6 +118,8 @@ Public Class Form1
             reportViewer1.RefreshReport()
         Catch ex As Exception
             'Ich geh hier mal davon aus, das das Combobox-Event zu früh gezündet hat...
+            ' That is while ValueMember is still unset; a failure after that is shown.
+            If ComboBox1.ValueMember <> "" Then MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -143,10 +145,10 @@ Public Class Form1
 
     Private Sub dataGridView1_SelectionChanged(sender As Object, e As EventArgs) Handles dataGridView1.SelectionChanged
 
-        If checkBox1.Checked Then
+        If checkBox1.Checked AndAlso GruppeGewaehlt() Then
             Dim DTView As DataTable = DirectCast(dataGridView2.DataSource, DataTable)
             ' The first column of the selected group row is used as its id. For example, group 3
-            ' gives the filter "ArtikelgruppenID = 3". This needs a current row in dataGridView1.
+            ' gives the filter "ArtikelgruppenID = 3". Without a current group row the filter stays.
             DTView.DefaultView.RowFilter = "ArtikelgruppenID = " & DirectCast(dataGridView1.CurrentRow.DataBoundItem, System.Data.DataRowView).Row(0).ToString
         End If
 
@@ -154,7 +156,7 @@ Public Class Form1
 
     Private Sub checkBox1_CheckedChanged(sender As Object, e As EventArgs) Handles checkBox1.CheckedChanged
 
-        If checkBox1.Checked Then
+        If checkBox1.Checked AndAlso GruppeGewaehlt() Then
             Dim DTView As DataTable = DirectCast(dataGridView2.DataSource, DataTable)
             DTView.DefaultView.RowFilter = "ArtikelgruppenID = " & DirectCast(dataGridView1.CurrentRow.DataBoundItem, System.Data.DataRowView).Row(0).ToString
         Else
@@ -170,12 +172,18 @@ Public Class Form1
         e.Row.Cells(0).Value = "?"
         e.Row.Cells(1).Value = "0"
         ' Cells are addressed by index, so this relies on the column order left after the removals
-        ' and the two appended combo columns. It also needs at least one tax rate row and a
-        ' selected group row.
+        ' and the two appended combo columns. It also needs at least one tax rate row; the group
+        ' is only filled in while a group row is selected.
         e.Row.Cells(2).Value = dsStammdaten.Tables("Steuersaetze").Rows(0).Field(Of Integer)("ID").ToString
-        e.Row.Cells(3).Value = DirectCast(dataGridView1.CurrentRow.DataBoundItem, System.Data.DataRowView).Row(0).ToString
+        If GruppeGewaehlt() Then e.Row.Cells(3).Value = DirectCast(dataGridView1.CurrentRow.DataBoundItem, System.Data.DataRowView).Row(0).ToString
 
     End Sub
+
+    ' True while dataGridView1 has a current group row with an id (not the new-row line).
+    Private Function GruppeGewaehlt() As Boolean
+        Return dataGridView1.CurrentRow IsNot Nothing AndAlso TypeOf dataGridView1.CurrentRow.DataBoundItem Is System.Data.DataRowView _
+            AndAlso Not IsDBNull(DirectCast(dataGridView1.CurrentRow.DataBoundItem, System.Data.DataRowView).Row(0))
+    End Function
 
     Private Sub button2_Click(sender As Object, e As EventArgs) Handles button2.Click
 

@@ -118,6 +118,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Beziehungen_MitgliedschaftenMitgliedslisteUndVorsitzender()
+        Klick("button1", "button9", "button10")
+        Assert.Null(Raster("dataGridView2").DataSource)
+        Assert.Empty(meldungen)
+
         AnlegenUndSichern()
         Klick("button2")
         Dim grid As DataGridView = Raster("dataGridView1")

@@ -14,6 +14,10 @@ Public Class Form1
 #End Region
 #Region "Context"
     Private Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
+        If ctx IsNot Nothing Then
+            RemoveHandler ctx.ObjectStateManager.ObjectStateManagerChanged, AddressOf ObjectStateManager_ObjectStateManagerChanged
+            ctx.Dispose()
+        End If
         ctx = New VereinDBEntities
         AddHandler ctx.ObjectStateManager.ObjectStateManagerChanged, AddressOf ObjectStateManager_ObjectStateManagerChanged
 
@@ -121,14 +125,18 @@ Public Class Form1
         dataGridView2.DataSource = vereine
     End Sub
     Private Sub button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button9.Click
-        Dim collection = ctx.Vereine.Include("Mitgliedsliste").Where(Function(v) v.Name.Contains("VB")).FirstOrDefault.Mitgliedsliste
+        Dim verein = ctx.Vereine.Include("Mitgliedsliste").Where(Function(v) v.Name.Contains("VB")).FirstOrDefault
+        ' Without a matching club the list stays empty.
+        Dim collection = If(verein Is Nothing, Nothing, verein.Mitgliedsliste)
         dataGridView2.DataSource = collection
     End Sub
 
     Private Sub button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button10.Click
         Dim ver = ctx.Vereine.Include("Vorsitzender").Where(Function(v) v.Name.Contains("VB")).FirstOrDefault()
+        ' Without a matching club nothing is shown, and a club without a chair shows only its name.
+        If ver Is Nothing Then Return
         MessageBox.Show(ver.Name)
-        MessageBox.Show(ver.Vorsitzender.Vorname & " " & ver.Vorsitzender.Nachname)
+        If ver.Vorsitzender IsNot Nothing Then MessageBox.Show(ver.Vorsitzender.Vorname & " " & ver.Vorsitzender.Nachname)
     End Sub
 
 

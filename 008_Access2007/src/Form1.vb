@@ -17,6 +17,7 @@ Public Class Form1
         Dim cat As New ADOX.Catalog
         ' Fails if the file already exists; the other buttons all open this path.
         cat.Create("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=c:\Acc2007Test.accdb")
+        cat.ActiveConnection.Close()
     End Sub
 
     Private Sub button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -43,6 +44,7 @@ Public Class Form1
         ' Set after the table is appended and targets fld, which at this point is the Bemerkung
         ' field, not Id.
         fld.Properties("AppendOnly").Value = True
+        dbAcc2007.Close()
     End Sub
 
     ' Anlage-Feld in bestehender ACCDB anlegen
@@ -62,6 +64,7 @@ Public Class Form1
         tbl.Fields.Append(fld)
         ' Tabelle zur Datenbank hinzufügen
         dbAcc2007.TableDefs.Append(tbl)
+        dbAcc2007.Close()
     End Sub
 
     Private Sub button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -84,6 +87,7 @@ Public Class Form1
             ' rs1.Update saves it.
             rs1Anhang.Update()
             rs1.Update()
+            dbAcc2007.Close()
         End If
     End Sub
 
@@ -100,9 +104,9 @@ Public Class Form1
         rs3.Fields("Bemerkung").Value = "Mein erster Text"
         rs3.Update()
 
-        ' After adding, the cursor stays put; MoveFirst picks the first stored row, the new one
-        ' only if the table was empty.
-        rs3.MoveFirst()
+        ' After adding, the cursor stays put; the bookmark of the last modified record makes the
+        ' new row current.
+        rs3.Bookmark = rs3.LastModified
         rs3.Edit()
         rs3.Fields("Bemerkung").Value = "Mein zweiter Text"
         rs3.Update()
@@ -110,6 +114,7 @@ Public Class Form1
         rs3.Edit()
         rs3.Fields("Bemerkung").Value = "Mein dritter Text"
         rs3.Update()
+        dbAcc2007.Close()
     End Sub
 
     Private Sub button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -121,17 +126,20 @@ Public Class Form1
         Dim rs2 As Recordset, rs2Anhang As Recordset2
 
         rs2 = dbAcc2007.OpenRecordset("tblAnlage")
-        ' Only the first row's attachments are read; an empty tblAnlage leaves no current record
-        ' and this access fails.
-        rs2Anhang = TryCast(rs2.Fields("Anhang").Value, Recordset2)
-
         ListBox1.Items.Clear()
-        While rs2Anhang.EOF = False
-            ListBox1.Items.Add(rs2Anhang.Fields("FileName").Value)
-            ListBox1.Items.Add(rs2Anhang.Fields("FileType").Value)
-            ListBox1.Items.Add(rs2Anhang.Fields("FileData").Value)
-            rs2Anhang.MoveNext()
+        ' Every row's attachments are read; an empty tblAnlage lists nothing.
+        While rs2.EOF = False
+            rs2Anhang = TryCast(rs2.Fields("Anhang").Value, Recordset2)
+
+            While rs2Anhang.EOF = False
+                ListBox1.Items.Add(rs2Anhang.Fields("FileName").Value)
+                ListBox1.Items.Add(rs2Anhang.Fields("FileType").Value)
+                ListBox1.Items.Add(rs2Anhang.Fields("FileData").Value)
+                rs2Anhang.MoveNext()
+            End While
+            rs2.MoveNext()
         End While
+        dbAcc2007.Close()
     End Sub
 
     Private Sub button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -156,5 +164,6 @@ Public Class Form1
         prp = fld.CreateProperty("TextFormat", 2, 1)
         ' Like AppendOnly, the property goes on Bemerkung after its table is appended.
         fld.Properties.Append(prp)
+        dbAcc2007.Close()
     End Sub
 End Class

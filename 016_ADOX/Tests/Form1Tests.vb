@@ -117,6 +117,7 @@ Public Class Form1Tests
         Press("Button15")
         Assert.Contains("        NachnameVorname -> [Nachname Vorname]", List("listBox1"))
         Assert.Contains("        RaumPerson -> [RaumID]", List("listBox1"))
+        Assert.Contains("        Temporary Table: False", List("listBox1"))
         Press("Button16")
         Assert.Contains("    SQL        : SELECT * FROM Kundenstammdaten", List("listBox1"))
         Press("Button17")

@@ -26,6 +26,7 @@ Public Class Form1
         ' A catalog can only read or change schema through an open connection assigned as
         ' ActiveConnection.
         mycat.ActiveConnection = cnn
+        cnn.Close()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -343,7 +344,7 @@ Public Class Form1
             For spalte = 0 To mycat.Tables(i).Properties.Count - 1
 
                 Try
-                    listBox1.Items.Add("        " + mycat.Tables(i).Properties(spalte).Name + ": " + mycat.Tables(i).Properties(spalte).Value)
+                    listBox1.Items.Add("        " + mycat.Tables(i).Properties(spalte).Name + ": " & mycat.Tables(i).Properties(spalte).Value)
                 Catch
                     'nichts tun
                 End Try

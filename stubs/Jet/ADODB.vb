@@ -67,6 +67,15 @@ Namespace ADODB
             End Get
         End Property
 
+        ' Closes the file and leaves the user roster.
+        Public Sub Close()
+            Sqlite.Close()
+            Sqlite = Nothing
+            SyncLock Roster
+                Roster.Remove(Me)
+            End SyncLock
+        End Sub
+
         ' Only Jet's user roster ({947bb102-5d43-11d1-bdbf-00c04fb92675}): who has the database open.
         Public Function OpenSchema(ByVal schema As SchemaEnum, Optional ByVal restrictions As Object = Nothing, Optional ByVal schemaID As Object = Nothing) As Recordset
             Dim t As New DataTable

@@ -60,7 +60,10 @@ Namespace ADOX
             Return cnn
         End Function
 
-        Public WriteOnly Property ActiveConnection() As Object
+        Public Property ActiveConnection() As Object
+            Get
+                Return _cnn
+            End Get
             Set(ByVal value As Object)
                 _cnn = DirectCast(value, ADODB.Connection)
             End Set

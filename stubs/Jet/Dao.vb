@@ -47,6 +47,10 @@ Namespace Microsoft.Office.Interop.Access.Dao
             If Not JetSchema.Exists(Cn, name) Then Throw JetSchema.Fail("Das Microsoft Access-Datenbankmodul findet die Eingabetabelle oder -abfrage '" & name & "' nicht.")
             Return New Recordset2(Me, name, Nothing)
         End Function
+
+        Public Sub Close()
+            Cn.Close()
+        End Sub
     End Class
 
     Public Class TableDefs
@@ -281,6 +285,7 @@ Namespace Microsoft.Office.Interop.Access.Dao
         Private ReadOnly _ids As New List(Of Long)
         Private _pos As Integer
         Private _mode As Integer ' 0 = none, 1 = AddNew, 2 = Edit
+        Private _lastModified As Object
         Private ReadOnly _buffer As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         Private ReadOnly _newAttachments As New Dictionary(Of String, Recordset2)(StringComparer.OrdinalIgnoreCase)
         ' Attachments: the parent's table, field and row (Nothing until the new parent row is saved)
@@ -320,6 +325,25 @@ Namespace Microsoft.Office.Interop.Access.Dao
             Get
                 Return _pos >= _ids.Count
             End Get
+        End Property
+
+        ' A bookmark is the row's rowid; LastModified is that of the record last added or edited.
+        Public ReadOnly Property LastModified() As Object
+            Get
+                Return _lastModified
+            End Get
+        End Property
+
+        Public Property Bookmark() As Object
+            Get
+                If EOF Then Throw NoCurrentRecord()
+                Return _ids(_pos)
+            End Get
+            Set(ByVal value As Object)
+                If Not _ids.Contains(CLng(value)) Then Throw JetSchema.Fail("Keine gültige Textmarke.")
+                _pos = _ids.IndexOf(CLng(value))
+                _mode = 0
+            End Set
         End Property
 
         Public Sub MoveFirst()
@@ -381,6 +405,7 @@ Namespace Microsoft.Office.Interop.Access.Dao
             _newAttachments.Clear()
             _buffer.Clear()
             _mode = 0
+            _lastModified = id
         End Sub
 
         Private Function Insert(ByVal values As Dictionary(Of String, Object)) As Long
