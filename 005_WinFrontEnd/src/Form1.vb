@@ -181,8 +181,8 @@ Public Class Form1
 
     ' True while dataGridView1 has a current group row with an id (not the new-row line).
     Private Function GruppeGewaehlt() As Boolean
-        Return dataGridView1.CurrentRow IsNot Nothing AndAlso TypeOf dataGridView1.CurrentRow.DataBoundItem Is System.Data.DataRowView _
-            AndAlso Not IsDBNull(DirectCast(dataGridView1.CurrentRow.DataBoundItem, System.Data.DataRowView).Row(0))
+        Dim zeile As System.Data.DataRowView = If(dataGridView1.CurrentRow Is Nothing, Nothing, TryCast(dataGridView1.CurrentRow.DataBoundItem, System.Data.DataRowView))
+        Return zeile IsNot Nothing AndAlso Not IsDBNull(zeile.Row(0))
     End Function
 
     Private Sub button2_Click(sender As Object, e As EventArgs) Handles button2.Click

@@ -340,8 +340,9 @@ Namespace Microsoft.Office.Interop.Access.Dao
                 Return _ids(_pos)
             End Get
             Set(ByVal value As Object)
-                If Not _ids.Contains(CLng(value)) Then Throw JetSchema.Fail("Keine gültige Textmarke.")
-                _pos = _ids.IndexOf(CLng(value))
+                Dim i As Integer = _ids.IndexOf(CLng(value))
+                If i < 0 Then Throw JetSchema.Fail("Keine gültige Textmarke.")
+                _pos = i
                 _mode = 0
             End Set
         End Property
