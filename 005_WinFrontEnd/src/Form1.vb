@@ -34,7 +34,7 @@ Public Class Form1
         dataGridView2.Columns("NettoPreis").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         
         Dim MwStColumn As New DataGridViewComboBoxColumn
-        With MWStColumn
+        With MwStColumn
             .DataSource = dsStammdaten.Tables("Steuersaetze")
             .DataPropertyName = "MwStSatz"
             .ValueMember = "Id"
