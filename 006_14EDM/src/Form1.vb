@@ -104,7 +104,7 @@ Public Class Form1
         ' True only when TryGetObjectByKey finds the club; that lookup attaches the stored copy,
         ' which ApplyPropertyChanges needs as a target. If it is not found, nothing is applied and
         ' SaveChanges has no change to write.
-        If (Not ctx.TryGetObjectByKey(key, currentValue)) = False Then
+        If ctx.TryGetObjectByKey(key, currentValue) Then
             ctx.ApplyPropertyChanges("Vereine", v)
         End If
 
@@ -145,7 +145,7 @@ Public Class Form1
     Private Sub button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button11.Click
         listBox1.Items.Clear()
         For Each entry As ObjectStateEntry In ctx.ObjectStateManager.GetObjectStateEntries(EntityState.Modified)
-            listBox1.Items.Add("Änderung für: " & entry.EntityKey.EntityContainerName & "." & entry.EntityKey.EntitySetName.ToString & "." & entry.EntityKey.EntityKeyValues.First().Key & " = " & entry.EntityKey.EntityKeyValues.First().Value)
+            listBox1.Items.Add("Änderung für: " & entry.EntityKey.EntityContainerName & "." & entry.EntityKey.EntitySetName & "." & entry.EntityKey.EntityKeyValues.First().Key & " = " & entry.EntityKey.EntityKeyValues.First().Value)
 
             ' Original and current records share one field layout, so index i names the same field
             ' in both.
