@@ -13,15 +13,12 @@ Public Class CSpesen
     Public Shared Function getSpesen(ByVal beginn As Date, ByVal ende As Date) As Double
         Dim _beginn As Date
         Dim _ende As Date
-        Dim tmpDate As String
         Dim tmpSpesen As Double = 0
 
         ' The round-trip through the short date string drops the time, leaving midnight.
-        tmpDate = beginn.ToShortDateString
-        _beginn = Convert.ToDateTime(tmpDate)
-        tmpDate = ende.ToShortDateString
-        _ende = Convert.ToDateTime(tmpDate)
-        Dim cTage As Integer = CInt((_ende - _beginn).Days) + 1
+        _beginn = Convert.ToDateTime(beginn.ToShortDateString)
+        _ende = Convert.ToDateTime(ende.ToShortDateString)
+        Dim cTage As Integer = (_ende - _beginn).Days + 1
 
         If cTage = 1 Then tmpSpesen += oneDay(beginn, ende)
         If cTage > 1 Then
