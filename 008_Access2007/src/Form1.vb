@@ -2,7 +2,6 @@ Imports Microsoft.Office.Interop.Access.Dao
 
 Public Class Form1
 
-#Region "Form1 ReWrite Code and use"
     Public Sub New()
 
         ' This call is required by the Windows Form Designer.
@@ -11,7 +10,6 @@ Public Class Form1
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-#End Region
 
     Private Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim cat As New ADOX.Catalog
@@ -161,7 +159,7 @@ Public Class Form1
         dbAcc2007.TableDefs.Append(tbl)
 
         ' Bei einem Memo-Feld das RTF-Format aktivieren
-        prp = fld.CreateProperty("TextFormat", 2, 1)
+        prp = fld.CreateProperty("TextFormat", DataTypeEnum.dbByte, 1)
         ' Like AppendOnly, the property goes on Bemerkung after its table is appended.
         fld.Properties.Append(prp)
         dbAcc2007.Close()

@@ -9,6 +9,7 @@ Imports Jet
 Namespace Microsoft.Office.Interop.Access.Dao
 
     Public Enum DataTypeEnum
+        dbByte = 2
         dbLong = 4
         dbText = 10
         dbMemo = 12
