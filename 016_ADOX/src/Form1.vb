@@ -196,7 +196,6 @@ Public Class Form1
         Dim mycat As New Catalog
 
         Dim cnn As New ADODB.Connection
-        Dim cmdAbfrage As New ADODB.Command
         cnn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=c:\testdb.mdb"
         cnn.Open()
         mycat.ActiveConnection = cnn
@@ -293,7 +292,6 @@ Public Class Form1
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
 
-        Dim mycat As New Catalog
         Dim cnn As New ADODB.Connection
 
         'Connection-String und geöffnete Connection übergeben
@@ -534,20 +532,20 @@ Public Class Form1
         rights = mycat.Users("Admin").GetPermissions("Mitarbeiter", ADOX.ObjectTypeEnum.adPermObjTable, Nothing)
         ' Each line masks a single bit; for example, rights = 3072 (1024 + 2048) shows True for
         ' ReadDesign and WriteDesign and False for the other three.
-        listBox1.Items.Add("   adRightReadDesign: " & ((CType(rights, Integer) And 1024) = 1024).ToString)
-        listBox1.Items.Add("   adRightWriteDesign: " & ((CType(rights, Integer) And 2048) = 2048).ToString)
-        listBox1.Items.Add("   adRightCreate: " & ((CType(rights, Integer) And 16384) = 16384).ToString)
-        listBox1.Items.Add("   adRightDelete: " & ((CType(rights, Integer) And 65536) = 65536).ToString)
-        listBox1.Items.Add("   adRightInsert: " & ((CType(rights, Integer) And 32768) = 32768).ToString)
+        listBox1.Items.Add("   adRightReadDesign: " & ((rights And RightsEnum.adRightReadDesign) = RightsEnum.adRightReadDesign).ToString)
+        listBox1.Items.Add("   adRightWriteDesign: " & ((rights And RightsEnum.adRightWriteDesign) = RightsEnum.adRightWriteDesign).ToString)
+        listBox1.Items.Add("   adRightCreate: " & ((rights And RightsEnum.adRightCreate) = RightsEnum.adRightCreate).ToString)
+        listBox1.Items.Add("   adRightDelete: " & ((rights And RightsEnum.adRightDelete) = RightsEnum.adRightDelete).ToString)
+        listBox1.Items.Add("   adRightInsert: " & ((rights And RightsEnum.adRightInsert) = RightsEnum.adRightInsert).ToString)
         listBox1.Items.Add("")
 
         listBox1.Items.Add("Admins")
         rights = mycat.Groups("Admins").GetPermissions("Mitarbeiter", ADOX.ObjectTypeEnum.adPermObjTable, Nothing)
-        listBox1.Items.Add("   adRightReadDesign: " & ((CType(rights, Integer) And 1024) = 1024).ToString)
-        listBox1.Items.Add("   adRightWriteDesign: " & ((CType(rights, Integer) And 2048) = 2048).ToString)
-        listBox1.Items.Add("   adRightCreate: " & ((CType(rights, Integer) And 16384) = 16384).ToString)
-        listBox1.Items.Add("   adRightDelete: " & ((CType(rights, Integer) And 65536) = 65536).ToString)
-        listBox1.Items.Add("   adRightInsert: " & ((CType(rights, Integer) And 32768) = 32768).ToString)
+        listBox1.Items.Add("   adRightReadDesign: " & ((rights And RightsEnum.adRightReadDesign) = RightsEnum.adRightReadDesign).ToString)
+        listBox1.Items.Add("   adRightWriteDesign: " & ((rights And RightsEnum.adRightWriteDesign) = RightsEnum.adRightWriteDesign).ToString)
+        listBox1.Items.Add("   adRightCreate: " & ((rights And RightsEnum.adRightCreate) = RightsEnum.adRightCreate).ToString)
+        listBox1.Items.Add("   adRightDelete: " & ((rights And RightsEnum.adRightDelete) = RightsEnum.adRightDelete).ToString)
+        listBox1.Items.Add("   adRightInsert: " & ((rights And RightsEnum.adRightInsert) = RightsEnum.adRightInsert).ToString)
         listBox1.Items.Add("")
 
     End Sub
